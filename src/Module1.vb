@@ -1,0 +1,13 @@
+Imports Microsoft.Win32.Registry
+Imports Microsoft.Win32.RegistryKey
+Imports System.Drawing.Imaging
+Imports System.Math
+
+
+Module Module1
+    Public file_path As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\garvotro\"
+    Public exepas As String = My.Application.Info.DirectoryPath & "\"
+    Public toziru As Integer = 0
+    Public mean As String
+    Public timerstart As Boolean = False
+End Module
