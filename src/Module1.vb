@@ -6,7 +6,7 @@ Imports System.Math
 
 Module Module1
     Public file_path As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\garvotro\"
-    Public exepas As String = My.Application.Info.DirectoryPath & "\"
+    Public exepas As String = My.Application.Info.DirectoryPath & IO.Path.DirectorySeparatorChar
     Public toziru As Integer = 0
     Public mean As String
     Public timerstart As Boolean = False

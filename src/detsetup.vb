@@ -107,20 +107,20 @@ Public Class detsetup
                             "土曜日は " & Ststart & " から " & Stfinish & vbCrLf & _
                             "日曜日は " & Sunstart & " から " & Sunfinish & vbCrLf & vbCrLf & _
                             "までウェブブラウザが使えないよう" & vbCrLf & "設定されています。"
-            DateTimePicker1.Text = Mstart
-            DateTimePicker2.Text = Mfinish
-            DateTimePicker4.Text = Tustart
-            DateTimePicker3.Text = Tufinish
-            DateTimePicker6.Text = Wstart
-            DateTimePicker5.Text = Wfinish
-            DateTimePicker8.Text = Thstart
-            DateTimePicker7.Text = Thfinish
-            DateTimePicker10.Text = Fstart
-            DateTimePicker9.Text = Ffinish
-            DateTimePicker12.Text = Ststart
-            DateTimePicker11.Text = Stfinish
-            DateTimePicker14.Text = Sunstart
-            DateTimePicker13.Text = Sunfinish
+            DateTimePicker1.Value = Today + CDate(Mstart).TimeOfDay
+            DateTimePicker2.Value = Today + CDate(Mfinish).TimeOfDay
+            DateTimePicker4.Value = Today + CDate(Tustart).TimeOfDay
+            DateTimePicker3.Value = Today + CDate(Tufinish).TimeOfDay
+            DateTimePicker6.Value = Today + CDate(Wstart).TimeOfDay
+            DateTimePicker5.Value = Today + CDate(Wfinish).TimeOfDay
+            DateTimePicker8.Value = Today + CDate(Thstart).TimeOfDay
+            DateTimePicker7.Value = Today + CDate(Thfinish).TimeOfDay
+            DateTimePicker10.Value = Today + CDate(Fstart).TimeOfDay
+            DateTimePicker9.Value = Today + CDate(Ffinish).TimeOfDay
+            DateTimePicker12.Value = Today + CDate(Ststart).TimeOfDay
+            DateTimePicker11.Value = Today + CDate(Stfinish).TimeOfDay
+            DateTimePicker14.Value = Today + CDate(Sunstart).TimeOfDay
+            DateTimePicker13.Value = Today + CDate(Sunfinish).TimeOfDay
             DateTimePicker1.Enabled = False
             DateTimePicker2.Enabled = False
             DateTimePicker3.Enabled = False

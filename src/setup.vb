@@ -52,7 +52,7 @@ Partial Public Class setup
 
         Else
             'passあるなら'
-            Dim syo5 As New Bitmap(exepas & "\cc.jpg")
+            Dim syo5 As New Bitmap(exepas & "cc.jpg")
             PictureBox2.Image = syo5
             TextBox1.ReadOnly = True
             TextBox2.ReadOnly = True
@@ -61,9 +61,9 @@ Partial Public Class setup
             PictureBox3.Image = syo5
 
             '開始時間の設定
-            DateTimePicker1.Text = kaishi
+            DateTimePicker1.Value = Today + CDate(kaishi).TimeOfDay
             'リミット時間の設定
-            DateTimePicker2.Text = syuuryou
+            DateTimePicker2.Value = Today + CDate(syuuryou).TimeOfDay
             DateTimePicker1.Enabled = False
             DateTimePicker2.Enabled = False
             pasuwado = 1
@@ -107,12 +107,11 @@ Partial Public Class setup
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         DateTimePicker1.Enabled = False
         DateTimePicker2.Enabled = False
-        Dim syo5 As New Bitmap(exepas & "\cc.jpg")
+        Dim syo5 As New Bitmap(exepas & "cc.jpg")
         PictureBox3.Image = syo5
 
         zikan = 1
-        Dim detail As New detsetup()
-        detail.Show()
+        detsetup.Show()
 
 
     End Sub
@@ -132,7 +131,7 @@ Partial Public Class setup
                 TextBox1.BackColor = Color.Gray
                 TextBox2.BackColor = Color.Gray
                 pasuwado = 1
-                Dim syo5 As New Bitmap(exepas & "\cc.jpg")
+                Dim syo5 As New Bitmap(exepas & "cc.jpg")
                 PictureBox2.Image = syo5
                 MsgBox("パスワードを設定しました")
             Else
@@ -150,7 +149,7 @@ Partial Public Class setup
             tkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro")
             tkey.SetValue("pass", "")
             pasuwado = 0
-            Dim syo5 As New Bitmap(exepas & "\set3.jpg")
+            Dim syo5 As New Bitmap(exepas & "set3.jpg")
             PictureBox2.Image = syo5
             MsgBox("パスワードをクリアしました。新しいパスワードを入力してください")
             'パスをクリア。
@@ -175,7 +174,7 @@ Partial Public Class setup
             DateTimePicker2.Enabled = False
             'ここで時間の設定を制限
             zikan = 1
-            Dim syo5 As New Bitmap(exepas & "\cc.jpg")
+            Dim syo5 As New Bitmap(exepas & "cc.jpg")
             PictureBox3.Image = syo5
             MsgBox("毎日" & kaishi & "から" & syuuryou & "までウェブブラウザが使えないよう設定されました。")
 
@@ -184,7 +183,7 @@ Partial Public Class setup
             DateTimePicker1.Enabled = True
             DateTimePicker2.Enabled = True
             zikan = 0
-            Dim syo5 As New Bitmap(exepas & "\set3.jpg")
+            Dim syo5 As New Bitmap(exepas & "set3.jpg")
             PictureBox3.Image = syo5
 
         End If
@@ -205,6 +204,12 @@ Partial Public Class setup
 
     Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
         Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub setup_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If (e.Button And System.Windows.Forms.MouseButtons.Left) = System.Windows.Forms.MouseButtons.Left Then
+            mousePoint = New Point(e.X, e.Y)
+        End If
     End Sub
 
     Private Sub setup_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
