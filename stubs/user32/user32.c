@@ -93,18 +93,25 @@ int GetForegroundWindow(void)
     return (int)w;
 }
 
-/* The top-level window's title in UTF-8, or NULL; free it with XFree. */
+/* The top-level window's title in UTF-8, or NULL; free it with free(). */
 static char *title(Display *dpy, Window w)
 {
     unsigned char *data;
+    XTextProperty name;
+    char **list, *text = NULL;
+    int count;
     w = toplevel(dpy, w);
-    if (!w)
-        return NULL;
-    if (property(dpy, w, "_NET_WM_NAME", XInternAtom(dpy, "UTF8_STRING", False), &data))
-        return (char *)data;
-    if (property(dpy, w, "WM_NAME", AnyPropertyType, &data))
-        return (char *)data;
-    return NULL;
+    if (w && property(dpy, w, "_NET_WM_NAME", XInternAtom(dpy, "UTF8_STRING", False), &data)) {
+        text = strdup((char *)data);
+        XFree(data);
+    } else if (w && XGetWMName(dpy, w, &name)) {
+        if (Xutf8TextPropertyToTextList(dpy, &name, &list, &count) >= Success && count > 0) {
+            text = strdup(list[0]);
+            XFreeStringList(list);
+        }
+        XFree(name.value);
+    }
+    return text;
 }
 
 static int copy(const char *text, char *buffer, int size)
@@ -124,8 +131,7 @@ int GetWindowTextLengthA(Window w)
     Display *dpy = display();
     char *text = dpy ? title(dpy, w) : NULL;
     int n = text ? (int)strlen(text) : 0;
-    if (text)
-        XFree(text);
+    free(text);
     return n;
 }
 
@@ -134,8 +140,7 @@ int GetWindowText(Window w, char *buffer, int size)
     Display *dpy = display();
     char *text = dpy ? title(dpy, w) : NULL;
     int n = copy(text, buffer, size);
-    if (text)
-        XFree(text);
+    free(text);
     return n;
 }
 
