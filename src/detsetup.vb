@@ -40,29 +40,29 @@ Public Class detsetup
         fpath = fname & "name.txt"
         flag = fname & "touroku.txt"
         'ファイルを開く
-        FileOpen(1, fpath, OpenMode.Input)
+        Dim sr As New StreamReader(fpath, System.Text.Encoding.GetEncoding(932))
         'データの読み込み
         ListBox1.Items.Clear()
         i = 0
-        Do Until EOF(1)
-            dir = LineInput(1)
+        Do Until sr.EndOfStream
+            dir = sr.ReadLine()
             'リストボックスに格納
             ListBox1.Items.Add(dir)
             i = i + 1
         Loop
-        FileClose(1)
+        sr.Close()
 
-        FileOpen(1, flag, OpenMode.Input)
+        Dim sr2 As New StreamReader(flag, System.Text.Encoding.GetEncoding(932))
         'データの読み込み
         ListBox2.Items.Clear()
         i = 0
-        Do Until EOF(1)
-            dir = LineInput(1)
+        Do Until sr2.EndOfStream
+            dir = sr2.ReadLine()
             'リストボックスに格納
             ListBox2.Items.Add(dir)
             i = i + 1
         Loop
-        FileClose(1)
+        sr2.Close()
 
         'メインのユーザーの値を読み書きできるようにする 
         Dim regkey As RegistryKey = _
