@@ -95,6 +95,13 @@ Module Ui
         target.GetType().GetMethod("On" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(target, {If(e, EventArgs.Empty)})
     End Sub
 
+    ' Opens an xterm of the given class and title as another program's window, and gives it the focus.
+    Function OtherWindow(ByVal kurasu As String, ByVal title As String) As Process
+        Dim p As Process = Process.Start("xterm", "-class " & kurasu & " -T " & title)
+        Process.Start("xdotool", "search --sync --class " & kurasu & " windowfocus --sync").WaitForExit()
+        Return p
+    End Function
+
     Function Opened(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).FirstOrDefault()
     End Function
