@@ -44,12 +44,26 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub TheMenuShowsTheSettingsAndTheirChangeGoesOnThroughThePassword()
+    Sub TheMenuShowsTheDailyWeeklyAndDailyTooSettingsAndTheUsesLeftAndTheirChangeAsksThePassword()
         Run(Sub()
-                Key("Software\garvotro").SetValue("pass", "abc")
+                Dim reg As RegistryKey = Key("Software\garvotro")
+                reg.SetValue("pass", "abc")
+                reg.SetValue("start", "21:00")
+                reg.SetValue("finish", "07:00")
                 Dim main As Form1 = Start()
                 main.ToolStripMenuItem2.PerformClick()
                 Dim show As setshow = Opened(Of setshow)()
+                Dim daily As String = "毎日21:00 から 07:00" & vbCrLf & "までウェブブラウザが使えないよう設定されています。"
+                Assert.Equal({"曜日ごとの設定はされていません。", "", daily, "試用版は後13回使用できます。"}, {show.Label1.Text, show.Label2.Text, show.Label3.Text, show.Label4.Text})
+                show.Dispose()
+                Key("Software\garvotro\week").SetValue("weekab", "1")
+                Key("Software\garvotro\week").SetValue("Msta", "10:00")
+                Key("Software\garvotro\week").SetValue("Mfin", "12:00")
+                reg.SetValue("mainichi", "1")
+                main.ToolStripMenuItem2.PerformClick()
+                show = Opened(Of setshow)()
+                Assert.StartsWith("月曜日は 10:00 から 12:00" & vbCrLf, show.Label1.Text)
+                Assert.Equal({"毎日の設定は有効にされています。", daily}, {show.Label2.Text, show.Label3.Text})
                 show.Button1.PerformClick()
                 Assert.True(show.IsDisposed)
                 Assert.NotNull(Opened(Of password)())
