@@ -30,8 +30,8 @@ Partial Class Form1
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer5 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer1 = New System.Timers.Timer
+        Me.Timer5 = New System.Timers.Timer
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -82,10 +82,14 @@ Partial Class Form1
         'Timer1
         '
         Me.Timer1.Interval = 1000
+        Me.Timer1.SynchronizingObject = Me
+        Me.components.Add(Me.Timer1)
         '
         'Timer5
         '
         Me.Timer5.Interval = 1000
+        Me.Timer5.SynchronizingObject = Me
+        Me.components.Add(Me.Timer5)
         '
         'Form1
         '
@@ -109,6 +113,6 @@ Partial Class Form1
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As System.Timers.Timer
+    Friend WithEvents Timer5 As System.Timers.Timer
 End Class

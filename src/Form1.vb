@@ -124,7 +124,7 @@ Public Class Form1
     End Function
 
     'ブラウザと登録したソフトを閉じる
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Elapsed
         If Not kinshizikan(Now) Then
             Exit Sub
         End If
@@ -140,7 +140,7 @@ Public Class Form1
     End Sub
 
     'システム時間が変更されたらパスワードを要求する
-    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
+    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Elapsed
         Dim ima As Long = Now.Ticks
         If mean <> "" And mean <> "0" Then
             Dim sa As Long = ima - CLng(mean)
