@@ -90,6 +90,7 @@ Public Class DetsetupTests
                 Assert.Equal(d.Label23.Text, Messages.Last)
                 Assert.False(d.DateTimePicker1.Enabled Or d.CheckBox1.Enabled)
                 d.Button3.PerformClick()
+                Assert.True(d.IsDisposed)
                 d = Forms.detsetup
                 d.Show()
                 Assert.Equal("20:00", d.DateTimePicker1.Value.ToString("HH:mm"))
