@@ -365,7 +365,7 @@ Public Class detsetup
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If Not ListBox1.Items.Count = 0 AndAlso ListBox1.SelectedIndex >= 0 Then
             Dim a2 As Integer = ListBox1.SelectedIndex
-            ListBox1.Items.Remove(ListBox1.SelectedItem)
+            ListBox1.Items.RemoveAt(a2)
             ListBox2.Items.RemoveAt(a2)
         End If
 

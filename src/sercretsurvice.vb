@@ -6,7 +6,7 @@ Public Class sercretsurvice
     Dim passans As String
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        If answering = TextBox1.Text Then
+        If answering IsNot Nothing AndAlso answering = TextBox1.Text Then
             MsgBox("パスワードはこちらです。" & vbCrLf & passans)
             Me.Close()
         Else
