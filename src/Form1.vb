@@ -56,6 +56,7 @@ Public Class Form1
         Else
             e.Cancel = True
         End If
+        reg.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -83,6 +84,7 @@ Public Class Form1
         Else
             MsgBox("秘密の質問は設定されていません。")
         End If
+        reg.Close()
     End Sub
 
     '終了（パスワードを確認してから閉じる）
@@ -94,21 +96,22 @@ Public Class Form1
 
     '制限する時間かどうか
     Public Function kinshizikan(ByVal ima As Date) As Boolean
-        Dim reg As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro")
-        Dim week As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
-        If reg.GetValue("systemtime") = "1" Then
-            Return True
-        End If
-        If week.GetValue("weekab") = "1" Then
-            Dim youbi As String = New String() {"Sun", "M", "Tu", "W", "Th", "F", "St"}(ima.DayOfWeek)
-            If hanni(week.GetValue(youbi & "sta"), week.GetValue(youbi & "fin"), ima) Then
+        Using reg As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro"), _
+              week As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
+            If reg.GetValue("systemtime") = "1" Then
                 Return True
             End If
-            If reg.GetValue("mainichi") <> "1" Then
-                Return False
+            If week.GetValue("weekab") = "1" Then
+                Dim youbi As String = New String() {"Sun", "M", "Tu", "W", "Th", "F", "St"}(ima.DayOfWeek)
+                If hanni(week.GetValue(youbi & "sta"), week.GetValue(youbi & "fin"), ima) Then
+                    Return True
+                End If
+                If reg.GetValue("mainichi") <> "1" Then
+                    Return False
+                End If
             End If
-        End If
-        Return hanni(reg.GetValue("start"), reg.GetValue("finish"), ima)
+            Return hanni(reg.GetValue("start"), reg.GetValue("finish"), ima)
+        End Using
     End Function
 
     '開始から終了まで（日付をまたいでもよい）

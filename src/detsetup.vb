@@ -160,6 +160,8 @@ Public Class detsetup
         Else
             CheckBox3.Checked = True
         End If
+        regkey.Close()
+        regkey2.Close()
 
         If Not ListBox1.Items.Count = 0 Then
             ListBox1.SetSelected(0, True)
@@ -170,6 +172,7 @@ Public Class detsetup
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim regkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
         regkey.SetValue("weekab", CStr(0))
+        regkey.Close()
         DateTimePicker1.Enabled = False
         DateTimePicker2.Enabled = False
         DateTimePicker3.Enabled = False
@@ -224,6 +227,7 @@ Public Class detsetup
             regkey2.SetValue("Sunsta", Sunstart)
             regkey2.SetValue("Sunfin", Sunfinish)
             regkey2.SetValue("weekab", CStr(1))
+            regkey2.Close()
             Label23.Text = "月曜日は " & Mstart & " から " & Mfinish & vbCrLf & _
                             "火曜日は " & Tustart & " から " & Tufinish & vbCrLf & _
                             "水曜日は " & Wstart & " から " & Wfinish & vbCrLf & _
@@ -292,6 +296,7 @@ Public Class detsetup
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim regkey2 As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
         Dim flag2 As String = regkey2.GetValue("weekab")
+        regkey2.Close()
         If Button1.Text = "設定変更" Then
             Me.Close()
         Else
@@ -346,6 +351,7 @@ Public Class detsetup
             End If
         End If
         Timer1.Enabled = True
+        regkey.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -391,6 +397,7 @@ Public Class detsetup
             regkey2.SetValue("systemclock", CStr(0))
             Form1.Timer5.Enabled = False
         End If
+        regkey2.Close()
     End Sub
 
 
@@ -402,6 +409,7 @@ Public Class detsetup
             regkey2.SetValue("secretask", CStr(1))
             regkey2.SetValue("question", TextBox2.Text)
             regkey2.SetValue("secretanswer", TextBox3.Text)
+            regkey2.Close()
             MsgBox("秘密の質問は" & TextBox2.Text & vbCrLf & "答えは" & TextBox3.Text & "です。")
         End If
     End Sub
@@ -409,6 +417,7 @@ Public Class detsetup
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim regkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
         regkey.SetValue("secretask", CStr(0))
+        regkey.Close()
         MsgBox("秘密の質問は設定されていません。")
     End Sub
 End Class

@@ -12,6 +12,7 @@ Public Class password
 
     Private Sub password_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         toziru = 0
+        reg.Close()
     End Sub
 
     Private Sub password_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -22,6 +23,7 @@ Public Class password
                 Dim reg As Microsoft.Win32.RegistryKey = CurrentUser.CreateSubKey("Software\garvotro")
 
                 reg.SetValue("toziru", CStr(1))
+                reg.Close()
                 toziru = 0
                 Form1.Close()
             Else
@@ -40,6 +42,7 @@ Public Class password
                 Dim reg As Microsoft.Win32.RegistryKey = CurrentUser.CreateSubKey("Software\garvotro")
 
                 reg.SetValue("toziru", CStr(1))
+                reg.Close()
                 toziru = 0
                 Form1.Close()
             Else

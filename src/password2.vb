@@ -12,11 +12,14 @@ Public Class password2
     End Sub
 
     Private Sub password2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        reg.Close()
+        reg = CurrentUser.CreateSubKey("Software\garvotro")
         If seikou = 1 Then
             reg.SetValue("systemtime", CStr(0))
         Else
             reg.SetValue("systemtime", CStr(1))
         End If
+        reg.Close()
 
     End Sub
 

@@ -22,6 +22,8 @@ Public Class sercretsurvice
         passans = ass.GetValue("pass")
         asking = reg.GetValue("question")
         answering = reg.GetValue("secretanswer")
+        reg.Close()
+        ass.Close()
         Label1.Text = asking
     End Sub
 End Class

@@ -41,6 +41,7 @@ Public Class setshow
         Dim finisha As String
         starta = reg2.GetValue("start")
         finisha = reg2.GetValue("finish")
+        reg2.Close()
 
         If weekab = 0 Then
             Label1.Text = "曜日ごとの設定はされていません。"
@@ -69,6 +70,7 @@ Public Class setshow
                         "日曜日は " & Sunstart & " から " & Sunfinish & vbCrLf & vbCrLf & _
                         "までウェブブラウザが使えないよう" & vbCrLf & "設定されています。"
         End If
+        reg.Close()
 
         If mainich = 0 Then
             Label2.Text = ""

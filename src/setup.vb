@@ -29,11 +29,13 @@ Partial Public Class setup
 
         skey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
         Dim syuubann As String = CStr(skey.GetValue("weekab"))
+        skey.Close()
 
         tkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro")
         pass = CStr(tkey.GetValue("pass"))
         kaishi = CStr(tkey.GetValue("start"))
         syuuryou = CStr(tkey.GetValue("finish"))
+        tkey.Close()
 
         TextBox1.Text = pass
         TextBox2.Text = pass
@@ -80,6 +82,7 @@ Partial Public Class setup
         Dim skey As RegistryKey
         skey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
         Dim syuubann As String = CStr(skey.GetValue("weekab"))
+        skey.Close()
 
         If syuubann = 1 Then
             Label8.Text = "有効"
@@ -125,6 +128,7 @@ Partial Public Class setup
             If TextBox1.Text = TextBox2.Text Then
                 tkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro")
                 tkey.SetValue("pass", TextBox1.Text)
+                tkey.Close()
                 'ここでパスワードの入力を制限。 
                 TextBox1.ReadOnly = True
                 TextBox2.ReadOnly = True
@@ -148,6 +152,7 @@ Partial Public Class setup
             TextBox2.Clear()
             tkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro")
             tkey.SetValue("pass", "")
+            tkey.Close()
             pasuwado = 0
             Dim syo5 As New Bitmap(exepas & "set3.jpg")
             PictureBox2.Image = syo5
@@ -168,6 +173,7 @@ Partial Public Class setup
             tkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\garvotro")
             tkey.SetValue("start", kaishi)
             tkey.SetValue("finish", syuuryou)
+            tkey.Close()
 
 
             DateTimePicker1.Enabled = False

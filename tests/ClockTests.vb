@@ -25,7 +25,7 @@ Public Class ClockTests
         Run(Sub()
                 Key("Software\garvotro").SetValue("pass", "abc")
                 Key("Software\garvotro").SetValue("systemtime", "1")
-                Start()
+                Start().ToolStripMenuItem2.PerformClick()
                 Dim ask As password2 = Opened(Of password2)()
                 ask.TextBox1.Text = "abd"
                 ask.Button1.PerformClick()

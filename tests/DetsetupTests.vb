@@ -84,8 +84,7 @@ Public Class DetsetupTests
                 d.DateTimePicker1.Value = Today.AddHours(20)
                 d.DateTimePicker13.Value = Today.AddHours(6).AddMinutes(30)
                 d.Button1.PerformClick()
-                Dim week As RegistryKey = Key("Software\garvotro\week")
-                Assert.Equal({"1", "20:00", "06:30"}, {week.GetValue("weekab"), week.GetValue("Msta"), week.GetValue("Sunfin")})
+                Assert.Equal({"1", "20:00", "06:30"}, {Key("Software\garvotro\week").GetValue("weekab"), Key("Software\garvotro\week").GetValue("Msta"), Key("Software\garvotro\week").GetValue("Sunfin")})
                 Assert.StartsWith("月曜日は 20:00 から ", d.Label23.Text)
                 Assert.Equal(d.Label23.Text, Messages.Last)
                 Assert.False(d.DateTimePicker1.Enabled Or d.CheckBox1.Enabled)
@@ -103,7 +102,7 @@ Public Class DetsetupTests
                 Assert.Equal("曜日が設定されていません", Messages.Last)
                 Assert.False(d.IsDisposed)
                 d.Button6.PerformClick()
-                Assert.Equal("0", week.GetValue("weekab"))
+                Assert.Equal("0", Key("Software\garvotro\week").GetValue("weekab"))
                 Assert.Equal("設定されていません", d.Label23.Text)
                 Assert.False(d.DateTimePicker1.Enabled)
             End Sub)
@@ -113,17 +112,20 @@ Public Class DetsetupTests
     Sub CheckBoxesWriteTheirSettingsAndTheClockOptionTurnsTimer5()
         Run(Sub()
                 Dim d As detsetup = Details()
-                Dim reg As RegistryKey = Key("Software\garvotro")
                 mean = "123"
                 d.CheckBox1.Checked = True
                 d.CheckBox2.Checked = True
                 d.CheckBox3.Checked = True
-                Assert.Equal({"1", "1", "1", "0"}, {reg.GetValue("mainichi"), reg.GetValue("always"), reg.GetValue("systemclock"), mean})
+                Assert.Equal({"1", "1", "1", "0"}, {Key("Software\garvotro").GetValue("mainichi"), Key("Software\garvotro").GetValue("always"), Key("Software\garvotro").GetValue("systemclock"), mean})
                 Assert.True(Forms.Form1.Timer5.Enabled)
+                d.Button3.PerformClick()
+                d = Forms.detsetup
+                d.Show()
+                Assert.True(d.CheckBox1.Checked And d.CheckBox2.Checked And d.CheckBox3.Checked)
                 d.CheckBox1.Checked = False
                 d.CheckBox2.Checked = False
                 d.CheckBox3.Checked = False
-                Assert.Equal({"0", "0", "0"}, {reg.GetValue("mainichi"), reg.GetValue("always"), reg.GetValue("systemclock")})
+                Assert.Equal({"0", "0", "0"}, {Key("Software\garvotro").GetValue("mainichi"), Key("Software\garvotro").GetValue("always"), Key("Software\garvotro").GetValue("systemclock")})
                 Assert.False(Forms.Form1.Timer5.Enabled)
             End Sub)
     End Sub
@@ -132,16 +134,15 @@ Public Class DetsetupTests
     Sub TheSecretQuestionIsSetUnlessEmptyAndCleared()
         Run(Sub()
                 Dim d As detsetup = Details()
-                Dim week As RegistryKey = Key("Software\garvotro\week")
                 Raise(d.Button5, "Click")
                 Assert.Equal("入力されていません。", Messages.Last)
-                Assert.Null(week.GetValue("secretask"))
+                Assert.Null(Key("Software\garvotro\week").GetValue("secretask"))
                 d.TextBox2.Text = "ペットの名前は"
                 d.TextBox3.Text = "ポチ"
                 Raise(d.Button5, "Click")
-                Assert.Equal({"1", "ペットの名前は", "ポチ"}, {week.GetValue("secretask"), week.GetValue("question"), week.GetValue("secretanswer")})
+                Assert.Equal({"1", "ペットの名前は", "ポチ"}, {Key("Software\garvotro\week").GetValue("secretask"), Key("Software\garvotro\week").GetValue("question"), Key("Software\garvotro\week").GetValue("secretanswer")})
                 Raise(d.Button7, "Click")
-                Assert.Equal("0", week.GetValue("secretask"))
+                Assert.Equal("0", Key("Software\garvotro\week").GetValue("secretask"))
             End Sub)
     End Sub
 End Class
