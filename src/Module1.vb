@@ -1,9 +1,3 @@
-Imports Microsoft.Win32.Registry
-Imports Microsoft.Win32.RegistryKey
-Imports System.Drawing.Imaging
-Imports System.Math
-
-
 Module Module1
     Public file_path As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\garvotro\"
     Public exepas As String = My.Application.Info.DirectoryPath & IO.Path.DirectorySeparatorChar

@@ -1,5 +1,4 @@
 Imports Microsoft.Win32.Registry
-Imports Microsoft.Win32.RegistryKey
 
 Public Class password2
     Public reg As Microsoft.Win32.RegistryKey = CurrentUser.CreateSubKey("Software\garvotro")
