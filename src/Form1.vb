@@ -145,12 +145,12 @@ Public Class Form1
     'システム時間が変更されたらパスワードを要求する
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Elapsed
         Dim ima As Long = Now.Ticks
-        If mean <> "" And mean <> "0" Then
-            Dim sa As Long = ima - CLng(mean)
+        If zenkaizikan <> "" And zenkaizikan <> "0" Then
+            Dim sa As Long = ima - CLng(zenkaizikan)
             If (sa < 0 Or sa > TimeSpan.TicksPerMinute) AndAlso Not password2.Visible Then
                 password2.Show()
             End If
         End If
-        mean = CStr(ima)
+        zenkaizikan = CStr(ima)
     End Sub
 End Class

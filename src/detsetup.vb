@@ -26,40 +26,40 @@ Public Class detsetup
     End Property
 
     Private Sub detsetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim a As String
-        Dim semp As Integer
-        Dim flag As String
+        Dim always As String
+        Dim mainichi As Integer
+        Dim fpath2 As String
         Dim flag2 As String
         Dim fname As String
         Dim fpath As String
 
-        Dim dir As String
+        Dim item As String
         Dim i As Integer
         fname = System.Environment.GetFolderPath( _
              System.Environment.SpecialFolder.MyDocuments) & "\garvotro\"
         fpath = fname & "name.txt"
-        flag = fname & "touroku.txt"
+        fpath2 = fname & "touroku.txt"
         'ファイルを開く
         Dim sr As New StreamReader(fpath, System.Text.Encoding.GetEncoding(932))
         'データの読み込み
         ListBox1.Items.Clear()
         i = 0
         Do Until sr.EndOfStream
-            dir = sr.ReadLine()
+            item = sr.ReadLine()
             'リストボックスに格納
-            ListBox1.Items.Add(dir)
+            ListBox1.Items.Add(item)
             i = i + 1
         Loop
         sr.Close()
 
-        Dim sr2 As New StreamReader(flag, System.Text.Encoding.GetEncoding(932))
+        Dim sr2 As New StreamReader(fpath2, System.Text.Encoding.GetEncoding(932))
         'データの読み込み
         ListBox2.Items.Clear()
         i = 0
         Do Until sr2.EndOfStream
-            dir = sr2.ReadLine()
+            item = sr2.ReadLine()
             'リストボックスに格納
-            ListBox2.Items.Add(dir)
+            ListBox2.Items.Add(item)
             i = i + 1
         Loop
         sr2.Close()
@@ -67,8 +67,8 @@ Public Class detsetup
         'メインのユーザーの値を読み書きできるようにする 
         Dim regkey As RegistryKey = _
         Registry.CurrentUser.CreateSubKey("Software\garvotro")
-        semp = regkey.GetValue("mainichi")
-        If semp = 0 Then
+        mainichi = regkey.GetValue("mainichi")
+        If mainichi = 0 Then
             CheckBox1.Checked = False
         Else
             CheckBox1.Checked = True
@@ -148,14 +148,14 @@ Public Class detsetup
                         "時間変更によるインターネットの使用を防ぐことができます。"
 
         'チェックボックスの値を読み込む
-        a = regkey.GetValue("always")
-        If a = 0 Then
+        always = regkey.GetValue("always")
+        If always = 0 Then
             CheckBox2.Checked = False
         Else
             CheckBox2.Checked = True
         End If
-        Dim b As String = regkey.GetValue("systemclock")
-        If b = 0 Then
+        Dim systemclock As String = regkey.GetValue("systemclock")
+        If systemclock = 0 Then
             CheckBox3.Checked = False
         Else
             CheckBox3.Checked = True
@@ -370,9 +370,9 @@ Public Class detsetup
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If Not ListBox1.Items.Count = 0 AndAlso ListBox1.SelectedIndex >= 0 Then
-            Dim a2 As Integer = ListBox1.SelectedIndex
-            ListBox1.Items.RemoveAt(a2)
-            ListBox2.Items.RemoveAt(a2)
+            Dim index As Integer = ListBox1.SelectedIndex
+            ListBox1.Items.RemoveAt(index)
+            ListBox2.Items.RemoveAt(index)
         End If
 
     End Sub
@@ -388,16 +388,16 @@ Public Class detsetup
         End If
     End Sub
     Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
-        Dim regkey2 As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro")
-        mean = 0
+        Dim regkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro")
+        zenkaizikan = 0
         If CheckBox3.Checked Then
-            regkey2.SetValue("systemclock", CStr(1))
+            regkey.SetValue("systemclock", CStr(1))
             Form1.Timer5.Enabled = True
         Else
-            regkey2.SetValue("systemclock", CStr(0))
+            regkey.SetValue("systemclock", CStr(0))
             Form1.Timer5.Enabled = False
         End If
-        regkey2.Close()
+        regkey.Close()
     End Sub
 
 

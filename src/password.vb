@@ -16,7 +16,7 @@ Public Class password
 
     Private Sub password_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If passW = "" Then
-            Dim pass = New setup
+            Dim settei = New setup
             If toziru = 1 Then
 
                 Dim reg As Microsoft.Win32.RegistryKey = CurrentUser.CreateSubKey("Software\garvotro")
@@ -26,7 +26,7 @@ Public Class password
                 toziru = 0
                 Form1.Close()
             Else
-                pass.Show()
+                settei.Show()
                 Me.Close()
             End If
         End If
@@ -46,8 +46,8 @@ Public Class password
                 Form1.Close()
             Else
 
-                Dim pass = New setup
-                pass.Show()
+                Dim settei = New setup
+                settei.Show()
 
                 Me.Close()
             End If

@@ -17,13 +17,13 @@ Public Class sercretsurvice
     Private Sub sercretsurvice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim reg As Microsoft.Win32.RegistryKey
         reg = Registry.CurrentUser.CreateSubKey("Software\garvotro\week")
-        Dim ass As Microsoft.Win32.RegistryKey
-        ass = Registry.CurrentUser.CreateSubKey("Software\garvotro")
-        passans = ass.GetValue("pass")
+        Dim reg2 As Microsoft.Win32.RegistryKey
+        reg2 = Registry.CurrentUser.CreateSubKey("Software\garvotro")
+        passans = reg2.GetValue("pass")
         asking = reg.GetValue("question")
         answering = reg.GetValue("secretanswer")
         reg.Close()
-        ass.Close()
+        reg2.Close()
         Label1.Text = asking
     End Sub
 End Class

@@ -54,13 +54,13 @@ Partial Public Class setup
 
         Else
             'passあるなら'
-            Dim syo5 As New Bitmap(exepas & "cc.jpg")
-            PictureBox2.Image = syo5
+            Dim gazou As New Bitmap(exepas & "cc.jpg")
+            PictureBox2.Image = gazou
             TextBox1.ReadOnly = True
             TextBox2.ReadOnly = True
             TextBox1.BackColor = Color.Gray
             TextBox2.BackColor = Color.Gray
-            PictureBox3.Image = syo5
+            PictureBox3.Image = gazou
 
             '開始時間の設定
             DateTimePicker1.Value = Today + CDate(kaishi).TimeOfDay
@@ -110,8 +110,8 @@ Partial Public Class setup
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         DateTimePicker1.Enabled = False
         DateTimePicker2.Enabled = False
-        Dim syo5 As New Bitmap(exepas & "cc.jpg")
-        PictureBox3.Image = syo5
+        Dim gazou As New Bitmap(exepas & "cc.jpg")
+        PictureBox3.Image = gazou
 
         zikan = 1
         detsetup.Show()
@@ -135,8 +135,8 @@ Partial Public Class setup
                 TextBox1.BackColor = Color.Gray
                 TextBox2.BackColor = Color.Gray
                 pasuwado = 1
-                Dim syo5 As New Bitmap(exepas & "cc.jpg")
-                PictureBox2.Image = syo5
+                Dim gazou As New Bitmap(exepas & "cc.jpg")
+                PictureBox2.Image = gazou
                 MsgBox("パスワードを設定しました")
             Else
                 MsgBox("パスワードと確認のためにうちこまれたパスワードが違っています" & vbCrLf & _
@@ -154,8 +154,8 @@ Partial Public Class setup
             tkey.SetValue("pass", "")
             tkey.Close()
             pasuwado = 0
-            Dim syo5 As New Bitmap(exepas & "set3.jpg")
-            PictureBox2.Image = syo5
+            Dim gazou As New Bitmap(exepas & "set3.jpg")
+            PictureBox2.Image = gazou
             MsgBox("パスワードをクリアしました。新しいパスワードを入力してください")
             'パスをクリア。
         End If
@@ -180,8 +180,8 @@ Partial Public Class setup
             DateTimePicker2.Enabled = False
             'ここで時間の設定を制限
             zikan = 1
-            Dim syo5 As New Bitmap(exepas & "cc.jpg")
-            PictureBox3.Image = syo5
+            Dim gazou As New Bitmap(exepas & "cc.jpg")
+            PictureBox3.Image = gazou
             MsgBox("毎日" & kaishi & "から" & syuuryou & "までウェブブラウザが使えないよう設定されました。")
 
         Else
@@ -189,8 +189,8 @@ Partial Public Class setup
             DateTimePicker1.Enabled = True
             DateTimePicker2.Enabled = True
             zikan = 0
-            Dim syo5 As New Bitmap(exepas & "set3.jpg")
-            PictureBox3.Image = syo5
+            Dim gazou As New Bitmap(exepas & "set3.jpg")
+            PictureBox3.Image = gazou
 
         End If
     End Sub

@@ -112,11 +112,11 @@ Public Class DetsetupTests
     Sub CheckBoxesWriteTheirSettingsAndTheClockOptionTurnsTimer5()
         Run(Sub()
                 Dim d As detsetup = Details()
-                mean = "123"
+                zenkaizikan = "123"
                 d.CheckBox1.Checked = True
                 d.CheckBox2.Checked = True
                 d.CheckBox3.Checked = True
-                Assert.Equal({"1", "1", "1", "0"}, {Key("Software\garvotro").GetValue("mainichi"), Key("Software\garvotro").GetValue("always"), Key("Software\garvotro").GetValue("systemclock"), mean})
+                Assert.Equal({"1", "1", "1", "0"}, {Key("Software\garvotro").GetValue("mainichi"), Key("Software\garvotro").GetValue("always"), Key("Software\garvotro").GetValue("systemclock"), zenkaizikan})
                 Assert.True(Forms.Form1.Timer5.Enabled)
                 d.Button3.PerformClick()
                 d = Forms.detsetup

@@ -61,7 +61,7 @@ Module Ui
         If IO.Directory.Exists(file_path) Then IO.Directory.Delete(file_path, True)
         Messages.Clear()
         toziru = 0
-        mean = Nothing
+        zenkaizikan = Nothing
         timerstart = False
     End Sub
 
