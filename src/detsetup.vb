@@ -34,7 +34,6 @@ Public Class detsetup
         Dim fpath As String
 
         Dim item As String
-        Dim i As Integer
         fname = System.Environment.GetFolderPath( _
              System.Environment.SpecialFolder.MyDocuments) & "\garvotro\"
         fpath = fname & "name.txt"
@@ -43,24 +42,20 @@ Public Class detsetup
         Dim sr As New StreamReader(fpath, System.Text.Encoding.GetEncoding(932))
         'データの読み込み
         ListBox1.Items.Clear()
-        i = 0
         Do Until sr.EndOfStream
             item = sr.ReadLine()
             'リストボックスに格納
             ListBox1.Items.Add(item)
-            i = i + 1
         Loop
         sr.Close()
 
         Dim sr2 As New StreamReader(fpath2, System.Text.Encoding.GetEncoding(932))
         'データの読み込み
         ListBox2.Items.Clear()
-        i = 0
         Do Until sr2.EndOfStream
             item = sr2.ReadLine()
             'リストボックスに格納
             ListBox2.Items.Add(item)
-            i = i + 1
         Loop
         sr2.Close()
 
@@ -91,8 +86,8 @@ Public Class detsetup
             Tufinish = regkey2.GetValue("Tufin")
             Wstart = regkey2.GetValue("Wsta")
             Wfinish = regkey2.GetValue("Wfin")
-            Thstart = regkey2.GetValue("Thsta", Thstart)
-            Thfinish = regkey2.GetValue("Thfin", Thfinish)
+            Thstart = regkey2.GetValue("Thsta")
+            Thfinish = regkey2.GetValue("Thfin")
             Fstart = regkey2.GetValue("Fsta")
             Ffinish = regkey2.GetValue("Ffin")
             Ststart = regkey2.GetValue("Ststa")
@@ -189,7 +184,6 @@ Public Class detsetup
         DateTimePicker14.Enabled = False
         Button1.Text = "設定変更"
         MsgBox("曜日ごとの設定を無効にしました" & vbCrLf & "設定変更ボタンを押すとまた曜日ごとの設定が有効になります")
-        Button1.Text = "設定変更"
         Label23.Text = "設定されていません"
         CheckBox1.Enabled = False
     End Sub
@@ -333,8 +327,6 @@ Public Class detsetup
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim regkey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\garvotro")
-
         Timer1.Enabled = False
         If Label29.Text = "WindowsForms10.Window.8.app.0.33c0d9d" Or _
         Label29.Text = "WindowsForms10.Window.208.app.0.33c0d9d" Then
@@ -351,7 +343,6 @@ Public Class detsetup
             End If
         End If
         Timer1.Enabled = True
-        regkey.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -360,7 +351,7 @@ Public Class detsetup
         Else
             Dim length As Integer = GetWindowTextLength(ActiveWindowHandle)
             Dim sb As New System.Text.StringBuilder("" & vbNullChar, length + 1)
-            Dim ret As String = GetWindowText(ActiveWindowHandle, sb, sb.Capacity)
+            GetWindowText(ActiveWindowHandle, sb, sb.Capacity)
             TextBox1.Text = sb.ToString
             Dim sbClass As New System.Text.StringBuilder(255)
             GetClassName(ActiveWindowHandle, sbClass, sbClass.Capacity)
