@@ -34,6 +34,7 @@ Public Class Form1
         Else
             runkey.SetValue("garvotro", Application.ExecutablePath)
         End If
+        runkey.Close()
 
         If reg.GetValue("systemclock") = "1" Then
             Timer5.Enabled = True
